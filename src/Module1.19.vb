@@ -3,16 +3,7 @@
 ''' Public, so a caller may enter the chain at any point. From there the chain always runs forward
 ''' to its end and never back.
 ''' </summary>
-Module Module1
-
-    ''' <summary>
-    ''' Declared without New, so it stays Nothing until a list is assigned. The first Add in any
-    ''' routine below throws NullReferenceException if that has not happened. Nothing here clears
-    ''' it, so running the chain twice appends a second copy after the first. It is shared module
-    ''' state with no locking, and List(Of T) does not support concurrent writes, so two chains
-    ''' running at once can interleave their characters.
-    ''' </summary>
-    Dim _charBuffer As List(Of Char)
+Partial Module Module1
 
     ''' <summary>
     ''' Entry point for the full sequence. Starting from an empty buffer, the 150 routines in this

@@ -1,11 +1,4 @@
-Module Module1
-
-    ''' <summary>
-    ''' Shared by every step and never cleared here, so it must already hold a List(Of Char) before
-    ''' AppendCharStep00112 runs; if it is still Nothing, the first Add throws
-    ''' NullReferenceException and no step after it runs.
-    ''' </summary>
-    Private _charBuffer As List(Of Char)
+Partial Module Module1
 
     ''' <summary>
     ''' Entry point of the chain: no other step calls this one. One call appends all 151 characters
