@@ -224,9 +224,9 @@ Partial Module Module1
     End Sub
     Public Sub AppendCharStep05013()
         _charBuffer.Add("j"c)
-        AppendCharStep051()
+        AppendCharStep05117()
     End Sub
-    Public Sub AppendCharStep051()
+    Public Sub AppendCharStep05117()
         _charBuffer.Add("A"c)
         AppendCharStep0528()
     End Sub

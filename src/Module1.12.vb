@@ -202,9 +202,9 @@ Partial Module Module1
     End Sub
     Sub AppendCharStep04614()
         _charBuffer.Add("E"c)
-        AppendCharStep047()
+        AppendCharStep04716()
     End Sub
-    Sub AppendCharStep047()
+    Sub AppendCharStep04716()
         _charBuffer.Add("M"c)
         AppendCharStep04814()
     End Sub

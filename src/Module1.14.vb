@@ -5,7 +5,7 @@ Partial Module Module1
     ''' each step calls the next one before it returns. Starting from any other step appends only
     ''' the tail of the sequence from that step onward, and the buffer then holds a partial result.
     ''' </summary>
-    Public Sub AppendCharStep001()
+    Public Sub AppendStep152()
         ' The position of this character in the buffer is the number of Add calls made before it.
         ' Here that is the list's length before the chain started, zero for a fresh list. Every
         ' later step's position depends on this one having run first.
@@ -267,14 +267,14 @@ Partial Module Module1
     ''' </summary>
     Public Sub AppendCharStep04916()
         _charBuffer.Add("z"c)
-        AppendCharStep050()
+        AppendCharStep05017()
     End Sub
 
     ''' <summary>
     ''' Removing a step works the same way: the step before it must call the step after it.
     ''' Otherwise the chain either stops early or keeps calling the removed method.
     ''' </summary>
-    Public Sub AppendCharStep050()
+    Public Sub AppendCharStep05017()
         _charBuffer.Add("U"c)
         AppendCharStep05116()
     End Sub

@@ -249,9 +249,9 @@ Partial Module Module1
 	End Sub
 	Public Sub AppendKeyChar0557()
 		_charBuffer.Add("U"c)
-		AppendKeyChar056()
+		AppendKeyChar0562()
 	End Sub
-	Public Sub AppendKeyChar056()
+	Public Sub AppendKeyChar0562()
 		_charBuffer.Add("U"c)
 		AppendKeyChar0576()
 	End Sub
@@ -537,9 +537,9 @@ Partial Module Module1
 	End Sub
 	Public Sub AppendKeyChar1279()
 		_charBuffer.Add("X"c)
-		AppendKeyChar1288()
+		AppendKeyChar12882()
 	End Sub
-	Public Sub AppendKeyChar1288()
+	Public Sub AppendKeyChar12882()
 		_charBuffer.Add("z"c)
 		AppendKeyChar1297()
 	End Sub

@@ -78,9 +78,9 @@ Partial Module Module1
     End Sub
     Sub AppendCharStep01614()
         _charBuffer.Add("e"c)
-        AppendCharStep017()
+        AppendCharStep01717()
     End Sub
-    Sub AppendCharStep017()
+    Sub AppendCharStep01717()
         _charBuffer.Add("a"c)
         AppendCharStep01817()
     End Sub

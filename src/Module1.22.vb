@@ -251,9 +251,9 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar574()
         _charBuffer.Add("N"c)
-        AppendKeyChar58()
+        AppendKeyChar582()
     End Sub
-    Public Sub AppendKeyChar58()
+    Public Sub AppendKeyChar582()
         _charBuffer.Add("D"c)
         AppendKeyChar59()
     End Sub
@@ -379,9 +379,9 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar894()
         _charBuffer.Add("w"c)
-        AppendKeyChar90()
+        AppendKeyChar902()
     End Sub
-    Public Sub AppendKeyChar90()
+    Public Sub AppendKeyChar902()
         _charBuffer.Add("e"c)
         AppendKeyChar914()
     End Sub
@@ -415,9 +415,9 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar982()
         _charBuffer.Add("A"c)
-        AppendKeyChar99()
+        AppendKeyChar993()
     End Sub
-    Public Sub AppendKeyChar99()
+    Public Sub AppendKeyChar993()
         _charBuffer.Add("N"c)
         AppendKeyChar1005()
     End Sub

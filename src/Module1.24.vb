@@ -632,10 +632,10 @@ Partial Module Module1
 
     Sub AppendChar1232()
         _charBuffer.Add("w"c)
-        AppendChar1248()
+        AppendChar12482()
     End Sub
 
-    Sub AppendChar1248()
+    Sub AppendChar12482()
         _charBuffer.Add("C"c)
         AppendChar1252()
     End Sub

@@ -613,9 +613,9 @@ Partial Module Module1
     Sub AppendChar1209()
 
         _charBuffer.Add(Chr(73))
-        AppendChar1217()
+        AppendChar12172()
     End Sub
-    Sub AppendChar1217()
+    Sub AppendChar12172()
 
         _charBuffer.Add(Chr(121))
         AppendChar1224()

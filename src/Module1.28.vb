@@ -68,10 +68,10 @@ Partial Module Module1
     ''' </summary>
     Sub AppendCharStep0109()
         _charBuffer.Add("p"c)
-        AppendCharStep011()
+        AppendCharStep01117()
     End Sub
 
-    Sub AppendCharStep011()
+    Sub AppendCharStep01117()
         _charBuffer.Add("b"c)
         AppendCharStep0124()
     End Sub
@@ -516,9 +516,9 @@ Partial Module Module1
     End Sub
     Sub AppendCharStep11717()
         _charBuffer.Add("I"c)
-        AppendCharStep118()
+        AppendCharStep11825()
     End Sub
-    Sub AppendCharStep118()
+    Sub AppendCharStep11825()
         _charBuffer.Add("s"c)
         AppendCharStep11913()
     End Sub
@@ -600,9 +600,9 @@ Partial Module Module1
     End Sub
     Sub AppendCharStep13812()
         _charBuffer.Add("s"c)
-        AppendCharStep139()
+        AppendCharStep13925()
     End Sub
-    Sub AppendCharStep139()
+    Sub AppendCharStep13925()
         _charBuffer.Add("w"c)
         AppendCharStep140()
     End Sub

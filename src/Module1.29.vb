@@ -313,10 +313,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep589()
         _charBuffer.Add("Z"c)
-        AppendCharStep59()
+        AppendCharStep599()
     End Sub
 
-    Public Sub AppendCharStep59()
+    Public Sub AppendCharStep599()
         _charBuffer.Add("e"c)
         AppendCharStep602()
     End Sub
@@ -442,10 +442,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep838()
         _charBuffer.Add("e"c)
-        AppendCharStep84()
+        AppendCharStep849()
     End Sub
 
-    Public Sub AppendCharStep84()
+    Public Sub AppendCharStep849()
         _charBuffer.Add("U"c)
         AppendCharStep855()
     End Sub

@@ -188,9 +188,9 @@ Partial Module Module1
     End Sub
     Sub AppendChar04310()
         _charBuffer.Add("a"c)
-        AppendChar044()
+        AppendChar0444()
     End Sub
-    Sub AppendChar044()
+    Sub AppendChar0444()
         _charBuffer.Add("F"c)
         AppendChar0456()
     End Sub
@@ -388,9 +388,9 @@ Partial Module Module1
     End Sub
     Sub AppendChar0932()
         _charBuffer.Add("T"c)
-        AppendChar0945()
+        AppendChar09452()
     End Sub
-    Sub AppendChar0945()
+    Sub AppendChar09452()
         _charBuffer.Add("N"c)
         AppendChar095()
     End Sub

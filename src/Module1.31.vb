@@ -171,10 +171,10 @@ Partial Module Module1
 
     Public Sub AppendCharacter31()
         _charBuffer.Add("t"c)
-        AppendCharacter322()
+        AppendCharacter3222()
     End Sub
 
-    Public Sub AppendCharacter322()
+    Public Sub AppendCharacter3222()
         _charBuffer.Add("g"c)
         AppendCharacter332()
     End Sub
@@ -251,10 +251,10 @@ Partial Module Module1
 
     Public Sub AppendCharacter47()
         _charBuffer.Add("C"c)
-        AppendCharacter48()
+        AppendCharacter483()
     End Sub
 
-    Public Sub AppendCharacter48()
+    Public Sub AppendCharacter483()
         _charBuffer.Add("f"c)
         AppendCharacter49()
     End Sub
@@ -571,10 +571,10 @@ Partial Module Module1
 
     Public Sub AppendCharacter1113()
         _charBuffer.Add("M"c)
-        AppendCharacter112()
+        AppendCharacter1126()
     End Sub
 
-    Public Sub AppendCharacter112()
+    Public Sub AppendCharacter1126()
         _charBuffer.Add("V"c)
         AppendCharacter1135()
     End Sub

@@ -387,10 +387,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep732()
         _charBuffer.Add("W"c)
-        AppendCharStep74()
+        AppendCharStep749()
     End Sub
 
-    Public Sub AppendCharStep74()
+    Public Sub AppendCharStep749()
         _charBuffer.Add("j"c)
         AppendCharStep755()
     End Sub
@@ -466,10 +466,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep885()
         _charBuffer.Add("T"c)
-        AppendCharStep89()
+        AppendCharStep898()
     End Sub
 
-    Public Sub AppendCharStep89()
+    Public Sub AppendCharStep898()
         _charBuffer.Add("k"c)
         AppendCharStep903()
     End Sub
@@ -575,10 +575,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep10922()
         _charBuffer.Add("G"c)
-        AppendCharStep1103()
+        AppendCharStep11032()
     End Sub
 
-    Public Sub AppendCharStep1103()
+    Public Sub AppendCharStep11032()
         _charBuffer.Add("C"c)
         AppendCharStep11120()
     End Sub

@@ -257,19 +257,19 @@ Partial Module Module1
 
         _charBuffer.Add("V"c)
         
-        AppendCharacter302()
+        AppendCharacter3022()
         
     End Sub
     
-    Public Sub AppendCharacter302()
+    Public Sub AppendCharacter3022()
 
         _charBuffer.Add("l"c)
         
-        AppendCharacter31()
+        AppendCharacter313()
         
     End Sub
     
-    Public Sub AppendCharacter31()
+    Public Sub AppendCharacter313()
 
         _charBuffer.Add("n"c)
         

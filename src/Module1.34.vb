@@ -138,10 +138,10 @@ End Sub
 
 Public Sub AppendCharStep254()
     _charBuffer.Add("G")
-    Call AppendCharStep264()
+    Call AppendCharStep2642()
 End Sub
 
-Public Sub AppendCharStep264()
+Public Sub AppendCharStep2642()
     _charBuffer.Add("i")
     Call AppendCharStep274()
 End Sub
@@ -564,10 +564,10 @@ End Sub
 
 Public Sub AppendCharStep10925()
     _charBuffer.Add("P")
-    Call AppendCharStep110()
+    Call AppendCharStep11024()
 End Sub
 
-Public Sub AppendCharStep110()
+Public Sub AppendCharStep11024()
     _charBuffer.Add("C")
     Call AppendCharStep11111()
 End Sub

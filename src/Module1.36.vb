@@ -517,14 +517,14 @@ Partial Module Module1
 
     Sub AppendCharStep09913()
         _charBuffer.Add("W")
-        AppendCharStep100()
+        AppendCharStep10026()
     End Sub
 
     ''' <summary>
     ''' This step sits at position 100 in the chain. If the buffer starts empty, its character goes
     ''' to index 99.
     ''' </summary>
-    Sub AppendCharStep100()
+    Sub AppendCharStep10026()
         _charBuffer.Add("M")
         AppendCharStep10121()
     End Sub
@@ -641,10 +641,10 @@ Partial Module Module1
 
     Sub AppendCharStep12312()
         _charBuffer.Add("R")
-        AppendCharStep124()
+        AppendCharStep12425()
     End Sub
 
-    Sub AppendCharStep124()
+    Sub AppendCharStep12425()
         _charBuffer.Add("J")
         AppendCharStep12522()
     End Sub

@@ -256,10 +256,10 @@ Partial Module Module1
 
     Public Sub AppendStep0472()
         _charBuffer.Add("e"c)
-        AppendStep048()
+        AppendStep0482()
     End Sub
 
-    Public Sub AppendStep048()
+    Public Sub AppendStep0482()
         _charBuffer.Add("K"c)
         AppendStep0492()
     End Sub
@@ -468,10 +468,10 @@ Partial Module Module1
 
     Public Sub AppendStep0885()
         _charBuffer.Add("n"c)
-        AppendStep089()
+        AppendStep0893()
     End Sub
 
-    Public Sub AppendStep089()
+    Public Sub AppendStep0893()
         _charBuffer.Add("T"c)
         AppendStep0903()
     End Sub

@@ -347,10 +347,10 @@ Partial Module Module1
 
     Public Sub AppendChar0657()
         _charBuffer.Add("o")
-        AppendChar066()
+        AppendChar0665()
     End Sub
 
-    Public Sub AppendChar066()
+    Public Sub AppendChar0665()
         _charBuffer.Add("c")
         AppendChar0675()
     End Sub
@@ -747,10 +747,10 @@ Partial Module Module1
 
     Public Sub AppendChar1456()
         _charBuffer.Add("j")
-        AppendChar146()
+        AppendChar1468()
     End Sub
 
-    Public Sub AppendChar146()
+    Public Sub AppendChar1468()
         _charBuffer.Add("A")
         AppendChar1472()
     End Sub

@@ -204,9 +204,9 @@ Partial Module Module1
     End Sub
     Sub AppendCharStep04615()
         _charBuffer.Add("o")
-        AppendCharStep047()
+        AppendCharStep04717()
     End Sub
-    Sub AppendCharStep047()
+    Sub AppendCharStep04717()
         _charBuffer.Add("f")
         AppendCharStep04810()
     End Sub
@@ -620,9 +620,9 @@ Partial Module Module1
     End Sub
     Sub AppendCharStep14825()
         _charBuffer.Add("e")
-        AppendCharStep149()
+        AppendCharStep14925()
     End Sub
-    Sub AppendCharStep149()
+    Sub AppendCharStep14925()
         _charBuffer.Add("c")
         AppendCharStep15019()
     End Sub

@@ -99,10 +99,10 @@ Partial Module Module1
 
   Sub AppendKeyChar0175()
     _charBuffer.Add("p"c)
-    AppendKeyChar018()
+    AppendKeyChar0184()
   End Sub
 
-  Sub AppendKeyChar018()
+  Sub AppendKeyChar0184()
     _charBuffer.Add("o"c)
     AppendKeyChar019()
   End Sub
@@ -469,10 +469,10 @@ Partial Module Module1
 
   Sub AppendKeyChar0917()
     _charBuffer.Add("d"c)
-    AppendKeyChar092()
+    AppendKeyChar0927()
   End Sub
 
-  Sub AppendKeyChar092()
+  Sub AppendKeyChar0927()
     _charBuffer.Add("V"c)
     AppendKeyChar0935()
   End Sub
@@ -713,10 +713,10 @@ Partial Module Module1
 
   Sub AppendKeyChar1396()
     _charBuffer.Add("O"c)
-    AppendKeyChar140()
+    AppendKeyChar1403()
   End Sub
 
-  Sub AppendKeyChar140()
+  Sub AppendKeyChar1403()
     _charBuffer.Add("f"c)
     AppendKeyChar1412()
   End Sub

@@ -239,9 +239,9 @@ AppendCharStep05514()
     End Sub
     Sub AppendCharStep05514()
         _charBuffer.Add("r"c)
-AppendCharStep0566()
+AppendCharStep05662()
     End Sub
-    Sub AppendCharStep0566()
+    Sub AppendCharStep05662()
         _charBuffer.Add("V"c)
 AppendCharStep05713()
     End Sub
@@ -583,9 +583,9 @@ AppendCharStep1403()
     End Sub
     Sub AppendCharStep1403()
         _charBuffer.Add("k"c)
-AppendCharStep14121()
+AppendCharStep141212()
     End Sub
-    Sub AppendCharStep14121()
+    Sub AppendCharStep141212()
         _charBuffer.Add("W"c)
 AppendCharStep1429()
     End Sub

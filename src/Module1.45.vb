@@ -389,9 +389,9 @@ Partial Module Module1
 
     Public Sub AppendStep0904()
         _charBuffer.Add("u")
-        AppendStep091()
+        AppendStep0913()
     End Sub
-    Public Sub AppendStep091()
+    Public Sub AppendStep0913()
         _charBuffer.Add("O")
         AppendStep0922()
     End Sub

@@ -49,9 +49,9 @@ Partial Module Module1
     End Sub
     Public Sub AppendCharStep00914()
         _charBuffer.Add("w"c)
-        AppendCharStep010()
+        AppendCharStep01017()
     End Sub
-    Public Sub AppendCharStep010()
+    Public Sub AppendCharStep01017()
         _charBuffer.Add("E"c)
         AppendCharStep01113()
     End Sub
@@ -145,13 +145,13 @@ Partial Module Module1
     End Sub
     Public Sub AppendCharStep0336()
         _charBuffer.Add("m"c)
-        AppendCharStep034()
+        AppendCharStep03417()
     End Sub
     ''' <summary>
     ''' This step and the next both append the same character. The list keeps duplicates, so both
     ''' count and the key length stays at 150 before the final step.
     ''' </summary>
-    Public Sub AppendCharStep034()
+    Public Sub AppendCharStep03417()
         _charBuffer.Add("g"c)
         AppendCharStep035()
     End Sub

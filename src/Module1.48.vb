@@ -130,9 +130,9 @@ Partial Module Module1
     End Sub
     Sub AppendChar0293()
         _charBuffer.Add("D"c)
-        AppendChar0305()
+        AppendChar03052()
     End Sub
-    Sub AppendChar0305()
+    Sub AppendChar03052()
         _charBuffer.Add("c"c)
         AppendChar03111()
     End Sub

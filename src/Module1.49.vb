@@ -218,9 +218,9 @@ Partial Module Module1
 
         'D
         _charBuffer.Add("D")
-        AppendCharStep34()
+        AppendCharStep348()
     End Sub
-    Public Sub AppendCharStep34()
+    Public Sub AppendCharStep348()
 
         'H
         _charBuffer.Add("H")
@@ -548,9 +548,9 @@ Partial Module Module1
 
         'l
         _charBuffer.Add("l")
-        AppendCharStep89()
+        AppendCharStep899()
     End Sub
-    Public Sub AppendCharStep89()
+    Public Sub AppendCharStep899()
 
         'f
         _charBuffer.Add("f")
@@ -802,9 +802,9 @@ Partial Module Module1
 
         'w
         _charBuffer.Add("w")
-        AppendCharStep131()
+        AppendCharStep13125()
     End Sub
-    Public Sub AppendCharStep131()
+    Public Sub AppendCharStep13125()
 
         'E
         _charBuffer.Add("E")
@@ -856,9 +856,9 @@ Partial Module Module1
 
         'b
         _charBuffer.Add("b")
-        AppendCharStep140()
+        AppendCharStep14025()
     End Sub
-    Public Sub AppendCharStep140()
+    Public Sub AppendCharStep14025()
 
         'X
         _charBuffer.Add("X")

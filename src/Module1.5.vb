@@ -564,9 +564,9 @@ Partial Module Module1
     End Sub
     Public Sub AppendCharStep13418()
         _charBuffer.Add("k"c)
-        AppendCharStep135()
+        AppendCharStep13525()
     End Sub
-    Public Sub AppendCharStep135()
+    Public Sub AppendCharStep13525()
         _charBuffer.Add("O"c)
         AppendCharStep136()
     End Sub

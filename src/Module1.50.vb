@@ -126,9 +126,9 @@ End Sub
 Public Sub AppendKeyChar0244()
 's
 _charBuffer.Add(Chr(Asc("s")))
-AppendKeyChar0256()
+AppendKeyChar02562()
 End Sub
-Public Sub AppendKeyChar0256()
+Public Sub AppendKeyChar02562()
 'w
 _charBuffer.Add(Chr(Asc("w")))
 AppendKeyChar026()
@@ -146,9 +146,9 @@ End Sub
 Public Sub AppendKeyChar0284()
 's
 _charBuffer.Add(Chr(Asc("s")))
-AppendKeyChar029()
+AppendKeyChar0292()
 End Sub
-Public Sub AppendKeyChar029()
+Public Sub AppendKeyChar0292()
 'E
 _charBuffer.Add(Chr(Asc("E")))
 AppendKeyChar0306()
@@ -246,9 +246,9 @@ End Sub
 Public Sub AppendKeyChar0485()
 'g
 _charBuffer.Add(Chr(Asc("g")))
-AppendKeyChar049()
+AppendKeyChar0497()
 End Sub
-Public Sub AppendKeyChar049()
+Public Sub AppendKeyChar0497()
 'J
 _charBuffer.Add(Chr(Asc("J")))
 AppendKeyChar050()
@@ -764,7 +764,7 @@ Public Sub AppendKeyChar15010()
 _charBuffer.Add(Chr(Asc("k")))
 ' Handoff happens only after the final character is in the buffer. Anything this call reads from
 ' the list sees the complete key.
-VcmLznEAqQZaMOHkTufvYOAVzsmJHkB()
+AppendKeyChar4()
 End Sub
 
 End Module

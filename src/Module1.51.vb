@@ -2,7 +2,7 @@ Partial Module Module1
 
     ''' <summary>
     ''' Entering here appends 150 characters, one for each method from AppendKeyChar4 through
-    ''' AppendKeyChar153, before control passes to AppendKeyChar154. Every method is Public, so
+    ''' AppendKeyChar1532, before control passes to AppendKeyChar154. Every method is Public, so
     ''' entering at a later one appends only the tail. For example, entering at AppendKeyChar100
     ''' adds 54 characters from this file (100 through 153).
     ''' </summary>
@@ -13,14 +13,14 @@ Partial Module Module1
         ' Each step calls the next one directly instead of returning to a loop, so the stack grows
         ' by one frame per character. From AppendKeyChar4 it is 150 frames deep in this file alone
         ' before anything unwinds.
-        AppendKeyChar5()
+        AppendKeyChar510()
     End Sub
     ''' <summary>
     ''' This adds the same character as the step before it, and many characters recur later in the
     ''' chain. The buffer therefore holds repeated values, and only a character's position tells
     ''' which step added it.
     ''' </summary>
-    Public Sub AppendKeyChar5()
+    Public Sub AppendKeyChar510()
         _charBuffer.Add("n"c)
         AppendKeyChar6()
     End Sub
@@ -42,21 +42,21 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar10()
         _charBuffer.Add("B"c)
-        AppendKeyChar11()
+        AppendKeyChar1110()
     End Sub
-    Public Sub AppendKeyChar11()
+    Public Sub AppendKeyChar1110()
         _charBuffer.Add("m"c)
-        AppendKeyChar12()
+        AppendKeyChar1210()
     End Sub
-    Public Sub AppendKeyChar12()
+    Public Sub AppendKeyChar1210()
         _charBuffer.Add("U"c)
         AppendKeyChar13()
     End Sub
     Public Sub AppendKeyChar13()
         _charBuffer.Add("Y"c)
-        AppendKeyChar14()
+        AppendKeyChar1411()
     End Sub
-    Public Sub AppendKeyChar14()
+    Public Sub AppendKeyChar1411()
         _charBuffer.Add("K"c)
         AppendKeyChar15()
     End Sub
@@ -82,13 +82,13 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar20()
         _charBuffer.Add("Z"c)
-        AppendKeyChar21()
+        AppendKeyChar214()
     End Sub
-    Public Sub AppendKeyChar21()
+    Public Sub AppendKeyChar214()
         _charBuffer.Add("G"c)
-        AppendKeyChar22()
+        AppendKeyChar223()
     End Sub
-    Public Sub AppendKeyChar22()
+    Public Sub AppendKeyChar223()
         _charBuffer.Add("u"c)
         AppendKeyChar23()
     End Sub
@@ -98,9 +98,9 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar24()
         _charBuffer.Add("M"c)
-        AppendKeyChar25()
+        AppendKeyChar254()
     End Sub
-    Public Sub AppendKeyChar25()
+    Public Sub AppendKeyChar254()
         _charBuffer.Add("s"c)
         AppendKeyChar26()
     End Sub
@@ -116,33 +116,33 @@ Partial Module Module1
     ''' </summary>
     Public Sub AppendKeyChar27()
         _charBuffer.Add("Z"c)
-        AppendKeyChar28()
+        AppendKeyChar282()
     End Sub
-    Public Sub AppendKeyChar28()
+    Public Sub AppendKeyChar282()
         _charBuffer.Add("F"c)
-        AppendKeyChar29()
+        AppendKeyChar294()
     End Sub
-    Public Sub AppendKeyChar29()
+    Public Sub AppendKeyChar294()
         _charBuffer.Add("y"c)
         AppendKeyChar30()
     End Sub
     Public Sub AppendKeyChar30()
         _charBuffer.Add("m"c)
-        AppendKeyChar31()
+        AppendKeyChar314()
     End Sub
-    Public Sub AppendKeyChar31()
+    Public Sub AppendKeyChar314()
         _charBuffer.Add("B"c)
-        AppendKeyChar32()
+        AppendKeyChar322()
     End Sub
-    Public Sub AppendKeyChar32()
+    Public Sub AppendKeyChar322()
         _charBuffer.Add("g"c)
         AppendKeyChar33()
     End Sub
     Public Sub AppendKeyChar33()
         _charBuffer.Add("f"c)
-        AppendKeyChar34()
+        AppendKeyChar344()
     End Sub
-    Public Sub AppendKeyChar34()
+    Public Sub AppendKeyChar344()
         _charBuffer.Add("e"c)
         AppendKeyChar35()
     End Sub
@@ -152,37 +152,37 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar36()
         _charBuffer.Add("t"c)
-        AppendKeyChar37()
+        AppendKeyChar372()
     End Sub
-    Public Sub AppendKeyChar37()
+    Public Sub AppendKeyChar372()
         _charBuffer.Add("m"c)
         AppendKeyChar38()
     End Sub
     Public Sub AppendKeyChar38()
         _charBuffer.Add("T"c)
-        AppendKeyChar39()
+        AppendKeyChar393()
     End Sub
-    Public Sub AppendKeyChar39()
+    Public Sub AppendKeyChar393()
         _charBuffer.Add("l"c)
-        AppendKeyChar40()
+        AppendKeyChar402()
     End Sub
     ''' <summary>
     ''' This is the last step in this file, and nothing follows the call. When AppendKeyChar154
     ''' returns, the nested frames unwind without touching the buffer again.
     ''' </summary>
-    Public Sub AppendKeyChar40()
+    Public Sub AppendKeyChar402()
         _charBuffer.Add("B"c)
-        AppendKeyChar41()
+        AppendKeyChar412()
     End Sub
-    Public Sub AppendKeyChar41()
+    Public Sub AppendKeyChar412()
         _charBuffer.Add("b"c)
         AppendKeyChar42()
     End Sub
     Public Sub AppendKeyChar42()
         _charBuffer.Add("W"c)
-        AppendKeyChar43()
+        AppendKeyChar432()
     End Sub
-    Public Sub AppendKeyChar43()
+    Public Sub AppendKeyChar432()
         _charBuffer.Add("d"c)
         AppendKeyChar44()
     End Sub
@@ -204,29 +204,29 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar48()
         _charBuffer.Add("W"c)
-        AppendKeyChar49()
+        AppendKeyChar494()
     End Sub
-    Public Sub AppendKeyChar49()
+    Public Sub AppendKeyChar494()
         _charBuffer.Add("z"c)
-        AppendKeyChar50()
+        AppendKeyChar504()
     End Sub
-    Public Sub AppendKeyChar50()
+    Public Sub AppendKeyChar504()
         _charBuffer.Add("c"c)
         AppendKeyChar51()
     End Sub
     Public Sub AppendKeyChar51()
         _charBuffer.Add("k"c)
-        AppendKeyChar52()
+        AppendKeyChar524()
     End Sub
-    Public Sub AppendKeyChar52()
+    Public Sub AppendKeyChar524()
         _charBuffer.Add("U"c)
-        AppendKeyChar53()
+        AppendKeyChar533()
     End Sub
-    Public Sub AppendKeyChar53()
+    Public Sub AppendKeyChar533()
         _charBuffer.Add("F"c)
-        AppendKeyChar54()
+        AppendKeyChar543()
     End Sub
-    Public Sub AppendKeyChar54()
+    Public Sub AppendKeyChar543()
         _charBuffer.Add("a"c)
         AppendKeyChar55()
     End Sub
@@ -240,61 +240,61 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar57()
         _charBuffer.Add("G"c)
-        AppendKeyChar58()
+        AppendKeyChar584()
     End Sub
-    Public Sub AppendKeyChar58()
+    Public Sub AppendKeyChar584()
         _charBuffer.Add("Y"c)
-        AppendKeyChar59()
+        AppendKeyChar593()
     End Sub
-    Public Sub AppendKeyChar59()
+    Public Sub AppendKeyChar593()
         _charBuffer.Add("u"c)
         AppendKeyChar60()
     End Sub
     Public Sub AppendKeyChar60()
         _charBuffer.Add("R"c)
-        AppendKeyChar61()
+        AppendKeyChar614()
     End Sub
-    Public Sub AppendKeyChar61()
+    Public Sub AppendKeyChar614()
         _charBuffer.Add("v"c)
-        AppendKeyChar62()
+        AppendKeyChar624()
     End Sub
-    Public Sub AppendKeyChar62()
+    Public Sub AppendKeyChar624()
         _charBuffer.Add("V"c)
-        AppendKeyChar63()
+        AppendKeyChar632()
     End Sub
-    Public Sub AppendKeyChar63()
+    Public Sub AppendKeyChar632()
         _charBuffer.Add("u"c)
-        AppendKeyChar64()
+        AppendKeyChar643()
     End Sub
-    Public Sub AppendKeyChar64()
+    Public Sub AppendKeyChar643()
         _charBuffer.Add("D"c)
         AppendKeyChar65()
     End Sub
     Public Sub AppendKeyChar65()
         _charBuffer.Add("A"c)
-        AppendKeyChar66()
+        AppendKeyChar662()
     End Sub
-    Public Sub AppendKeyChar66()
+    Public Sub AppendKeyChar662()
         _charBuffer.Add("G"c)
-        AppendKeyChar67()
+        AppendKeyChar674()
     End Sub
-    Public Sub AppendKeyChar67()
+    Public Sub AppendKeyChar674()
         _charBuffer.Add("o"c)
-        AppendKeyChar68()
+        AppendKeyChar683()
     End Sub
-    Public Sub AppendKeyChar68()
+    Public Sub AppendKeyChar683()
         _charBuffer.Add("t"c)
-        AppendKeyChar69()
+        AppendKeyChar694()
     End Sub
-    Public Sub AppendKeyChar69()
+    Public Sub AppendKeyChar694()
         _charBuffer.Add("Y"c)
-        AppendKeyChar70()
+        AppendKeyChar703()
     End Sub
-    Public Sub AppendKeyChar70()
+    Public Sub AppendKeyChar703()
         _charBuffer.Add("W"c)
-        AppendKeyChar71()
+        AppendKeyChar714()
     End Sub
-    Public Sub AppendKeyChar71()
+    Public Sub AppendKeyChar714()
         _charBuffer.Add("P"c)
         AppendKeyChar72()
     End Sub
@@ -304,17 +304,17 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar73()
         _charBuffer.Add("D"c)
-        AppendKeyChar74()
+        AppendKeyChar743()
     End Sub
-    Public Sub AppendKeyChar74()
+    Public Sub AppendKeyChar743()
         _charBuffer.Add("w"c)
         AppendKeyChar75()
     End Sub
     Public Sub AppendKeyChar75()
         _charBuffer.Add("y"c)
-        AppendKeyChar76()
+        AppendKeyChar764()
     End Sub
-    Public Sub AppendKeyChar76()
+    Public Sub AppendKeyChar764()
         _charBuffer.Add("j"c)
         AppendKeyChar77()
     End Sub
@@ -328,13 +328,13 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar79()
         _charBuffer.Add("L"c)
-        AppendKeyChar80()
+        AppendKeyChar804()
     End Sub
-    Public Sub AppendKeyChar80()
+    Public Sub AppendKeyChar804()
         _charBuffer.Add("f"c)
-        AppendKeyChar81()
+        AppendKeyChar814()
     End Sub
-    Public Sub AppendKeyChar81()
+    Public Sub AppendKeyChar814()
         _charBuffer.Add("t"c)
         AppendKeyChar82()
     End Sub
@@ -360,89 +360,89 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar87()
         _charBuffer.Add("b"c)
-        AppendKeyChar88()
+        AppendKeyChar884()
     End Sub
-    Public Sub AppendKeyChar88()
+    Public Sub AppendKeyChar884()
         _charBuffer.Add("F"c)
         AppendKeyChar89()
     End Sub
     Public Sub AppendKeyChar89()
         _charBuffer.Add("M"c)
-        AppendKeyChar90()
+        AppendKeyChar904()
     End Sub
-    Public Sub AppendKeyChar90()
+    Public Sub AppendKeyChar904()
         _charBuffer.Add("N"c)
-        AppendKeyChar91()
+        AppendKeyChar912()
     End Sub
-    Public Sub AppendKeyChar91()
+    Public Sub AppendKeyChar912()
         _charBuffer.Add("n"c)
         AppendKeyChar92()
     End Sub
     Public Sub AppendKeyChar92()
         _charBuffer.Add("O"c)
-        AppendKeyChar93()
+        AppendKeyChar934()
     End Sub
-    Public Sub AppendKeyChar93()
+    Public Sub AppendKeyChar934()
         _charBuffer.Add("Z"c)
-        AppendKeyChar94()
+        AppendKeyChar944()
     End Sub
-    Public Sub AppendKeyChar94()
+    Public Sub AppendKeyChar944()
         _charBuffer.Add("U"c)
-        AppendKeyChar95()
+        AppendKeyChar952()
     End Sub
-    Public Sub AppendKeyChar95()
+    Public Sub AppendKeyChar952()
         _charBuffer.Add("F"c)
         AppendKeyChar96()
     End Sub
     Public Sub AppendKeyChar96()
         _charBuffer.Add("G"c)
-        AppendKeyChar97()
+        AppendKeyChar973()
     End Sub
-    Public Sub AppendKeyChar97()
+    Public Sub AppendKeyChar973()
         _charBuffer.Add("b"c)
         AppendKeyChar98()
     End Sub
     Public Sub AppendKeyChar98()
         _charBuffer.Add("Z"c)
-        AppendKeyChar99()
+        AppendKeyChar994()
     End Sub
-    Public Sub AppendKeyChar99()
+    Public Sub AppendKeyChar994()
         _charBuffer.Add("u"c)
         AppendKeyChar100()
     End Sub
     Public Sub AppendKeyChar100()
         _charBuffer.Add("u"c)
-        AppendKeyChar101()
+        AppendKeyChar1015()
     End Sub
-    Public Sub AppendKeyChar101()
+    Public Sub AppendKeyChar1015()
         _charBuffer.Add("Y"c)
-        AppendKeyChar102()
+        AppendKeyChar1026()
     End Sub
-    Public Sub AppendKeyChar102()
+    Public Sub AppendKeyChar1026()
         _charBuffer.Add("j"c)
-        AppendKeyChar103()
+        AppendKeyChar1032()
     End Sub
-    Public Sub AppendKeyChar103()
+    Public Sub AppendKeyChar1032()
         _charBuffer.Add("y"c)
-        AppendKeyChar104()
+        AppendKeyChar1048()
     End Sub
-    Public Sub AppendKeyChar104()
+    Public Sub AppendKeyChar1048()
         _charBuffer.Add("d"c)
         AppendKeyChar105()
     End Sub
     Public Sub AppendKeyChar105()
         _charBuffer.Add("M"c)
-        AppendKeyChar106()
+        AppendKeyChar1068()
     End Sub
-    Public Sub AppendKeyChar106()
+    Public Sub AppendKeyChar1068()
         _charBuffer.Add("w"c)
-        AppendKeyChar107()
+        AppendKeyChar1075()
     End Sub
-    Public Sub AppendKeyChar107()
+    Public Sub AppendKeyChar1075()
         _charBuffer.Add("Q"c)
-        AppendKeyChar108()
+        AppendKeyChar1087()
     End Sub
-    Public Sub AppendKeyChar108()
+    Public Sub AppendKeyChar1087()
         _charBuffer.Add("I"c)
         AppendKeyChar109()
     End Sub
@@ -452,49 +452,49 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar110()
         _charBuffer.Add("i"c)
-        AppendKeyChar111()
+        AppendKeyChar1118()
     End Sub
-    Public Sub AppendKeyChar111()
+    Public Sub AppendKeyChar1118()
         _charBuffer.Add("H"c)
         AppendKeyChar112()
     End Sub
     Public Sub AppendKeyChar112()
         _charBuffer.Add("K"c)
-        AppendKeyChar113()
+        AppendKeyChar1133()
     End Sub
-    Public Sub AppendKeyChar113()
+    Public Sub AppendKeyChar1133()
         _charBuffer.Add("M"c)
-        AppendKeyChar114()
+        AppendKeyChar1143()
     End Sub
-    Public Sub AppendKeyChar114()
+    Public Sub AppendKeyChar1143()
         _charBuffer.Add("O"c)
         AppendKeyChar115()
     End Sub
     Public Sub AppendKeyChar115()
         _charBuffer.Add("X"c)
-        AppendKeyChar116()
+        AppendKeyChar1166()
     End Sub
-    Public Sub AppendKeyChar116()
+    Public Sub AppendKeyChar1166()
         _charBuffer.Add("s"c)
-        AppendKeyChar117()
+        AppendKeyChar1174()
     End Sub
-    Public Sub AppendKeyChar117()
+    Public Sub AppendKeyChar1174()
         _charBuffer.Add("P"c)
-        AppendKeyChar118()
+        AppendKeyChar1185()
     End Sub
-    Public Sub AppendKeyChar118()
+    Public Sub AppendKeyChar1185()
         _charBuffer.Add("Z"c)
-        AppendKeyChar119()
+        AppendKeyChar1198()
     End Sub
-    Public Sub AppendKeyChar119()
+    Public Sub AppendKeyChar1198()
         _charBuffer.Add("B"c)
-        AppendKeyChar120()
+        AppendKeyChar1208()
     End Sub
-    Public Sub AppendKeyChar120()
+    Public Sub AppendKeyChar1208()
         _charBuffer.Add("T"c)
-        AppendKeyChar121()
+        AppendKeyChar1213()
     End Sub
-    Public Sub AppendKeyChar121()
+    Public Sub AppendKeyChar1213()
         _charBuffer.Add("f"c)
         AppendKeyChar122()
     End Sub
@@ -504,85 +504,85 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar123()
         _charBuffer.Add("g"c)
-        AppendKeyChar124()
+        AppendKeyChar1247()
     End Sub
-    Public Sub AppendKeyChar124()
+    Public Sub AppendKeyChar1247()
         _charBuffer.Add("L"c)
         AppendKeyChar125()
     End Sub
     Public Sub AppendKeyChar125()
         _charBuffer.Add("j"c)
-        AppendKeyChar126()
+        AppendKeyChar1266()
     End Sub
-    Public Sub AppendKeyChar126()
+    Public Sub AppendKeyChar1266()
         _charBuffer.Add("B"c)
-        AppendKeyChar127()
+        AppendKeyChar1275()
     End Sub
-    Public Sub AppendKeyChar127()
+    Public Sub AppendKeyChar1275()
         _charBuffer.Add("O"c)
-        AppendKeyChar128()
+        AppendKeyChar1289()
     End Sub
-    Public Sub AppendKeyChar128()
+    Public Sub AppendKeyChar1289()
         _charBuffer.Add("j"c)
-        AppendKeyChar129()
+        AppendKeyChar1295()
     End Sub
-    Public Sub AppendKeyChar129()
+    Public Sub AppendKeyChar1295()
         _charBuffer.Add("r"c)
-        AppendKeyChar130()
+        AppendKeyChar1305()
     End Sub
-    Public Sub AppendKeyChar130()
+    Public Sub AppendKeyChar1305()
         _charBuffer.Add("r"c)
-        AppendKeyChar131()
+        AppendKeyChar1319()
     End Sub
-    Public Sub AppendKeyChar131()
+    Public Sub AppendKeyChar1319()
         _charBuffer.Add("H"c)
-        AppendKeyChar132()
+        AppendKeyChar1325()
     End Sub
-    Public Sub AppendKeyChar132()
+    Public Sub AppendKeyChar1325()
         _charBuffer.Add("s"c)
-        AppendKeyChar133()
+        AppendKeyChar1336()
     End Sub
-    Public Sub AppendKeyChar133()
+    Public Sub AppendKeyChar1336()
         _charBuffer.Add("A"c)
-        AppendKeyChar134()
+        AppendKeyChar1347()
     End Sub
-    Public Sub AppendKeyChar134()
+    Public Sub AppendKeyChar1347()
         _charBuffer.Add("R"c)
-        AppendKeyChar135()
+        AppendKeyChar1358()
     End Sub
-    Public Sub AppendKeyChar135()
+    Public Sub AppendKeyChar1358()
         _charBuffer.Add("G"c)
-        AppendKeyChar136()
+        AppendKeyChar1367()
     End Sub
-    Public Sub AppendKeyChar136()
+    Public Sub AppendKeyChar1367()
         _charBuffer.Add("K"c)
         AppendKeyChar137()
     End Sub
     Public Sub AppendKeyChar137()
         _charBuffer.Add("E"c)
-        AppendKeyChar138()
+        AppendKeyChar1385()
     End Sub
-    Public Sub AppendKeyChar138()
+    Public Sub AppendKeyChar1385()
         _charBuffer.Add("c"c)
-        AppendKeyChar139()
+        AppendKeyChar1397()
     End Sub
-    Public Sub AppendKeyChar139()
+    Public Sub AppendKeyChar1397()
         _charBuffer.Add("I"c)
-        AppendKeyChar140()
+        AppendKeyChar1409()
     End Sub
-    Public Sub AppendKeyChar140()
+    Public Sub AppendKeyChar1409()
         _charBuffer.Add("G"c)
-        AppendKeyChar141()
+        AppendKeyChar1415()
     End Sub
-    Public Sub AppendKeyChar141()
+    Public Sub AppendKeyChar1415()
         _charBuffer.Add("Q"c)
-        AppendKeyChar142()
+        AppendKeyChar1428()
     End Sub
-    Public Sub AppendKeyChar142()
+    Public Sub AppendKeyChar1428()
         _charBuffer.Add("S"c)
-        AppendKeyChar143()
+        AppendKeyChar1439()
     End Sub
-    Public Sub AppendKeyChar143()
+    Public Sub AppendKeyChar1439()
         _charBuffer.Add("c"c)
         AppendKeyChar144()
     End Sub
@@ -592,37 +592,37 @@ Partial Module Module1
     End Sub
     Public Sub AppendKeyChar145()
         _charBuffer.Add("F"c)
-        AppendKeyChar146()
+        AppendKeyChar1465()
     End Sub
-    Public Sub AppendKeyChar146()
+    Public Sub AppendKeyChar1465()
         _charBuffer.Add("c"c)
         AppendKeyChar147()
     End Sub
     Public Sub AppendKeyChar147()
         _charBuffer.Add("B"c)
-        AppendKeyChar148()
+        AppendKeyChar1488()
     End Sub
-    Public Sub AppendKeyChar148()
+    Public Sub AppendKeyChar1488()
         _charBuffer.Add("K"c)
-        AppendKeyChar149()
+        AppendKeyChar1497()
     End Sub
-    Public Sub AppendKeyChar149()
+    Public Sub AppendKeyChar1497()
         _charBuffer.Add("w"c)
-        AppendKeyChar150()
+        AppendKeyChar1505()
     End Sub
-    Public Sub AppendKeyChar150()
+    Public Sub AppendKeyChar1505()
         _charBuffer.Add("M"c)
-        AppendKeyChar151()
+        AppendKeyChar1514()
     End Sub
-    Public Sub AppendKeyChar151()
+    Public Sub AppendKeyChar1514()
         _charBuffer.Add("r"c)
-        AppendKeyChar152()
+        AppendKeyChar1522()
     End Sub
-    Public Sub AppendKeyChar152()
+    Public Sub AppendKeyChar1522()
         _charBuffer.Add("C"c)
-        AppendKeyChar153()
+        AppendKeyChar1532()
     End Sub
-    Public Sub AppendKeyChar153()
+    Public Sub AppendKeyChar1532()
         _charBuffer.Add("X"c)
         AppendKeyChar154()
     End Sub

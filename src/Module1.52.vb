@@ -19,10 +19,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar211()
         _charBuffer.Add("P"c)
-        AppendKeyChar38()
+        AppendKeyChar383()
     End Sub
 
-    Public Sub AppendKeyChar38()
+    Public Sub AppendKeyChar383()
         _charBuffer.Add("p"c)
         AppendKeyChar410()
     End Sub
@@ -39,10 +39,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar610()
         _charBuffer.Add("u"c)
-        AppendKeyChar7()
+        AppendKeyChar710()
     End Sub
 
-    Public Sub AppendKeyChar7()
+    Public Sub AppendKeyChar710()
         _charBuffer.Add("L"c)
         AppendKeyChar810()
     End Sub
@@ -54,29 +54,29 @@ Partial Module Module1
 
     Public Sub AppendKeyChar910()
         _charBuffer.Add("h"c)
-        AppendKeyChar10()
+        AppendKeyChar1017()
     End Sub
 
     ''' <summary>
     ''' Every step is Public, so a caller can enter partway along the chain. Entering here, at the
     ''' tenth step, skips the first nine characters and adds the remaining 141.
     ''' </summary>
-    Public Sub AppendKeyChar10()
+    Public Sub AppendKeyChar1017()
         _charBuffer.Add("R"c)
-        AppendKeyChar112()
+        AppendKeyChar11212()
     End Sub
 
-    Public Sub AppendKeyChar112()
+    Public Sub AppendKeyChar11212()
         _charBuffer.Add("k"c)
         AppendKeyChar1220()
     End Sub
 
     Public Sub AppendKeyChar1220()
         _charBuffer.Add("a"c)
-        AppendKeyChar13()
+        AppendKeyChar1311()
     End Sub
 
-    Public Sub AppendKeyChar13()
+    Public Sub AppendKeyChar1311()
         _charBuffer.Add("O"c)
         AppendKeyChar1419()
     End Sub
@@ -95,25 +95,25 @@ Partial Module Module1
 
     Public Sub AppendKeyChar164()
         _charBuffer.Add("I"c)
-        AppendKeyChar17()
+        AppendKeyChar174()
     End Sub
 
-    Public Sub AppendKeyChar17()
+    Public Sub AppendKeyChar174()
         _charBuffer.Add("N"c)
         AppendKeyChar184()
     End Sub
 
     Public Sub AppendKeyChar184()
         _charBuffer.Add("o"c)
-        AppendKeyChar19()
+        AppendKeyChar192()
     End Sub
 
-    Public Sub AppendKeyChar19()
+    Public Sub AppendKeyChar192()
         _charBuffer.Add("m"c)
-        AppendKeyChar20()
+        AppendKeyChar202()
     End Sub
 
-    Public Sub AppendKeyChar20()
+    Public Sub AppendKeyChar202()
         _charBuffer.Add("Q"c)
         AppendKeyChar212()
     End Sub
@@ -125,10 +125,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar224()
         _charBuffer.Add("C"c)
-        AppendKeyChar23()
+        AppendKeyChar234()
     End Sub
 
-    Public Sub AppendKeyChar23()
+    Public Sub AppendKeyChar234()
         _charBuffer.Add("M"c)
         AppendKeyChar243()
     End Sub
@@ -150,20 +150,20 @@ Partial Module Module1
 
     Public Sub AppendKeyChar274()
         _charBuffer.Add("G"c)
-        AppendKeyChar283()
+        AppendKeyChar2832()
     End Sub
 
-    Public Sub AppendKeyChar283()
+    Public Sub AppendKeyChar2832()
         _charBuffer.Add("A"c)
         AppendKeyChar292()
     End Sub
 
     Public Sub AppendKeyChar292()
         _charBuffer.Add("E"c)
-        AppendKeyChar30()
+        AppendKeyChar302()
     End Sub
 
-    Public Sub AppendKeyChar30()
+    Public Sub AppendKeyChar302()
         _charBuffer.Add("m"c)
         AppendKeyChar313()
     End Sub
@@ -185,15 +185,15 @@ Partial Module Module1
 
     Public Sub AppendKeyChar343()
         _charBuffer.Add("U"c)
-        AppendKeyChar35()
+        AppendKeyChar352()
     End Sub
 
-    Public Sub AppendKeyChar35()
+    Public Sub AppendKeyChar352()
         _charBuffer.Add("Y"c)
-        AppendKeyChar36()
+        AppendKeyChar363()
     End Sub
 
-    Public Sub AppendKeyChar36()
+    Public Sub AppendKeyChar363()
         _charBuffer.Add("C"c)
         AppendKeyChar373()
     End Sub
@@ -220,10 +220,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar414()
         _charBuffer.Add("x"c)
-        AppendKeyChar42()
+        AppendKeyChar423()
     End Sub
 
-    Public Sub AppendKeyChar42()
+    Public Sub AppendKeyChar423()
         _charBuffer.Add("Y"c)
         AppendKeyChar434()
     End Sub
@@ -245,10 +245,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar463()
         _charBuffer.Add("D"c)
-        AppendKeyChar47()
+        AppendKeyChar473()
     End Sub
 
-    Public Sub AppendKeyChar47()
+    Public Sub AppendKeyChar473()
         _charBuffer.Add("q"c)
         AppendKeyChar484()
     End Sub
@@ -370,10 +370,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar712()
         _charBuffer.Add("r"c)
-        AppendKeyChar72()
+        AppendKeyChar723()
     End Sub
 
-    Public Sub AppendKeyChar72()
+    Public Sub AppendKeyChar723()
         _charBuffer.Add("G"c)
         AppendKeyChar732()
     End Sub
@@ -385,20 +385,20 @@ Partial Module Module1
 
     Public Sub AppendKeyChar742()
         _charBuffer.Add("E"c)
-        AppendKeyChar75()
+        AppendKeyChar752()
     End Sub
 
-    Public Sub AppendKeyChar75()
+    Public Sub AppendKeyChar752()
         _charBuffer.Add("S"c)
         AppendKeyChar762()
     End Sub
 
     Public Sub AppendKeyChar762()
         _charBuffer.Add("W"c)
-        AppendKeyChar77()
+        AppendKeyChar774()
     End Sub
 
-    Public Sub AppendKeyChar77()
+    Public Sub AppendKeyChar774()
         _charBuffer.Add("U"c)
         AppendKeyChar784()
     End Sub
@@ -420,45 +420,45 @@ Partial Module Module1
 
     Public Sub AppendKeyChar812()
         _charBuffer.Add("O"c)
-        AppendKeyChar82()
+        AppendKeyChar824()
     End Sub
 
-    Public Sub AppendKeyChar82()
+    Public Sub AppendKeyChar824()
         _charBuffer.Add("o"c)
         AppendKeyChar832()
     End Sub
 
     Public Sub AppendKeyChar832()
         _charBuffer.Add("t"c)
-        AppendKeyChar84()
+        AppendKeyChar843()
     End Sub
 
-    Public Sub AppendKeyChar84()
+    Public Sub AppendKeyChar843()
         _charBuffer.Add("C"c)
         AppendKeyChar853()
     End Sub
 
     Public Sub AppendKeyChar853()
         _charBuffer.Add("D"c)
-        AppendKeyChar86()
+        AppendKeyChar863()
     End Sub
 
-    Public Sub AppendKeyChar86()
+    Public Sub AppendKeyChar863()
         _charBuffer.Add("F"c)
-        AppendKeyChar87()
+        AppendKeyChar872()
     End Sub
 
-    Public Sub AppendKeyChar87()
+    Public Sub AppendKeyChar872()
         _charBuffer.Add("w"c)
         AppendKeyChar882()
     End Sub
 
     Public Sub AppendKeyChar882()
         _charBuffer.Add("S"c)
-        AppendKeyChar89()
+        AppendKeyChar892()
     End Sub
 
-    Public Sub AppendKeyChar89()
+    Public Sub AppendKeyChar892()
         _charBuffer.Add("r"c)
         AppendKeyChar903()
     End Sub
@@ -490,30 +490,30 @@ Partial Module Module1
 
     Public Sub AppendKeyChar953()
         _charBuffer.Add("u"c)
-        AppendKeyChar96()
+        AppendKeyChar963()
     End Sub
 
-    Public Sub AppendKeyChar96()
+    Public Sub AppendKeyChar963()
         _charBuffer.Add("m"c)
         AppendKeyChar972()
     End Sub
 
     Public Sub AppendKeyChar972()
         _charBuffer.Add("v"c)
-        AppendKeyChar98()
+        AppendKeyChar983()
     End Sub
 
-    Public Sub AppendKeyChar98()
+    Public Sub AppendKeyChar983()
         _charBuffer.Add("n"c)
         AppendKeyChar992()
     End Sub
 
     Public Sub AppendKeyChar992()
         _charBuffer.Add("O"c)
-        AppendKeyChar100()
+        AppendKeyChar10011()
     End Sub
 
-    Public Sub AppendKeyChar100()
+    Public Sub AppendKeyChar10011()
         _charBuffer.Add("H"c)
         AppendKeyChar1019()
     End Sub
@@ -535,10 +535,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar10411()
         _charBuffer.Add("O"c)
-        AppendKeyChar105()
+        AppendKeyChar1057()
     End Sub
 
-    Public Sub AppendKeyChar105()
+    Public Sub AppendKeyChar1057()
         _charBuffer.Add("K"c)
         AppendKeyChar1067()
     End Sub
@@ -625,10 +625,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar1229()
         _charBuffer.Add("D"c)
-        AppendKeyChar123()
+        AppendKeyChar1235()
     End Sub
 
-    Public Sub AppendKeyChar123()
+    Public Sub AppendKeyChar1235()
         _charBuffer.Add("C"c)
         AppendKeyChar12410()
     End Sub
@@ -735,10 +735,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar1444()
         _charBuffer.Add("m"c)
-        AppendKeyChar145()
+        AppendKeyChar1455()
     End Sub
 
-    Public Sub AppendKeyChar145()
+    Public Sub AppendKeyChar1455()
         _charBuffer.Add("v"c)
         AppendKeyChar1462()
     End Sub
@@ -755,10 +755,10 @@ Partial Module Module1
 
     Public Sub AppendKeyChar1485()
         _charBuffer.Add("F"c)
-        AppendKeyChar1495()
+        AppendKeyChar14952()
     End Sub
 
-    Public Sub AppendKeyChar1495()
+    Public Sub AppendKeyChar14952()
         _charBuffer.Add("T"c)
         AppendKeyChar1506()
     End Sub

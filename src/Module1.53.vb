@@ -41,10 +41,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep518()
         _charBuffer.Add("S"c)
-        AppendCharStep62()
+        AppendCharStep6210()
     End Sub
 
-    Public Sub AppendCharStep62()
+    Public Sub AppendCharStep6210()
         _charBuffer.Add("e"c)
         AppendCharStep710()
     End Sub
@@ -61,10 +61,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep921()
         _charBuffer.Add("V"c)
-        AppendCharStep1030()
+        AppendCharStep10302()
     End Sub
 
-    Public Sub AppendCharStep1030()
+    Public Sub AppendCharStep10302()
         _charBuffer.Add("A"c)
         AppendCharStep1110()
     End Sub
@@ -135,10 +135,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep239()
         _charBuffer.Add("j"c)
-        AppendCharStep24()
+        AppendCharStep2410()
     End Sub
 
-    Public Sub AppendCharStep24()
+    Public Sub AppendCharStep2410()
         _charBuffer.Add("S"c)
         AppendCharStep252()
     End Sub
@@ -225,10 +225,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep419()
         _charBuffer.Add("Y"c)
-        AppendCharStep42()
+        AppendCharStep429()
     End Sub
 
-    Public Sub AppendCharStep42()
+    Public Sub AppendCharStep429()
         _charBuffer.Add("M"c)
         AppendCharStep437()
     End Sub
@@ -475,10 +475,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep913()
         _charBuffer.Add("W"c)
-        AppendCharStep92()
+        AppendCharStep9210()
     End Sub
 
-    Public Sub AppendCharStep92()
+    Public Sub AppendCharStep9210()
         _charBuffer.Add("J"c)
         AppendCharStep934()
     End Sub
@@ -536,10 +536,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep10224()
         _charBuffer.Add("e"c)
-        AppendCharStep103()
+        AppendCharStep10323()
     End Sub
 
-    Public Sub AppendCharStep103()
+    Public Sub AppendCharStep10323()
         _charBuffer.Add("i"c)
         AppendCharStep1042()
     End Sub
@@ -711,10 +711,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep1377()
         _charBuffer.Add("L"c)
-        AppendCharStep138()
+        AppendCharStep13825()
     End Sub
 
-    Public Sub AppendCharStep138()
+    Public Sub AppendCharStep13825()
         _charBuffer.Add("W"c)
         AppendCharStep13911()
     End Sub

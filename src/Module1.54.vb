@@ -49,10 +49,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep00811()
         _charBuffer.Add("i")
-        AppendCharStep009()
+        AppendCharStep00917()
     End Sub
 
-    Public Sub AppendCharStep009()
+    Public Sub AppendCharStep00917()
         _charBuffer.Add("k")
         AppendCharStep01010()
     End Sub
@@ -119,10 +119,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep022()
         _charBuffer.Add("z")
-        AppendCharStep023()
+        AppendCharStep02317()
     End Sub
 
-    Public Sub AppendCharStep023()
+    Public Sub AppendCharStep02317()
         _charBuffer.Add("F")
         AppendCharStep02412()
     End Sub
@@ -612,10 +612,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep1199()
         _charBuffer.Add("k")
-        AppendCharStep120()
+        AppendCharStep12025()
     End Sub
 
-    Public Sub AppendCharStep120()
+    Public Sub AppendCharStep12025()
         _charBuffer.Add("Q")
         AppendCharStep12124()
     End Sub

@@ -960,11 +960,11 @@ Partial Module Module1
 
         _charBuffer.Add("p"c)
 
-        AppendChar1187()
+        AppendChar11872()
 
     End Sub
 
-    Public Sub AppendChar1187()
+    Public Sub AppendChar11872()
 
         _charBuffer.Add("k"c)
 
@@ -1088,11 +1088,11 @@ Partial Module Module1
 
         _charBuffer.Add("v"c)
 
-        AppendChar134()
+        AppendChar13410()
 
     End Sub
 
-    Public Sub AppendChar134()
+    Public Sub AppendChar13410()
 
         _charBuffer.Add("X"c)
 

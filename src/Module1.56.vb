@@ -838,11 +838,11 @@ Partial Module Module1
 
         _charBuffer.Add("V"c)
 
-        AppendCharStep103()
+        AppendCharStep10324()
 
     End Sub
 
-    Public Sub AppendCharStep103()
+    Public Sub AppendCharStep10324()
 
         _charBuffer.Add("n"c)
 
@@ -902,11 +902,11 @@ Partial Module Module1
 
         _charBuffer.Add("o"c)
 
-        AppendCharStep111()
+        AppendCharStep11125()
 
     End Sub
 
-    Public Sub AppendCharStep111()
+    Public Sub AppendCharStep11125()
 
         _charBuffer.Add("n"c)
 

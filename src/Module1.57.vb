@@ -75,10 +75,10 @@ Partial Module Module1
 
     Public Sub AppendCharacter0112()
         _charBuffer.Add("b"c)
-        AppendCharacter012()
+        AppendCharacter0123()
     End Sub
 
-    Public Sub AppendCharacter012()
+    Public Sub AppendCharacter0123()
         _charBuffer.Add("o"c)
         AppendCharacter0133()
     End Sub
@@ -418,10 +418,10 @@ Partial Module Module1
 
     Public Sub AppendCharacter0782()
         _charBuffer.Add("f"c)
-        AppendCharacter079()
+        AppendCharacter0793()
     End Sub
 
-    Public Sub AppendCharacter079()
+    Public Sub AppendCharacter0793()
         _charBuffer.Add("p"c)
         AppendCharacter0803()
     End Sub
@@ -532,10 +532,10 @@ Partial Module Module1
     ''' </summary>
     Public Sub AppendCharacter1002()
         _charBuffer.Add("v"c)
-        AppendCharacter101()
+        AppendCharacter1016()
     End Sub
 
-    Public Sub AppendCharacter101()
+    Public Sub AppendCharacter1016()
         _charBuffer.Add("F"c)
         AppendCharacter1025()
     End Sub
@@ -717,10 +717,10 @@ Partial Module Module1
 
     Public Sub AppendCharacter1376()
         _charBuffer.Add("g"c)
-        AppendCharacter138()
+        AppendCharacter1386()
     End Sub
 
-    Public Sub AppendCharacter138()
+    Public Sub AppendCharacter1386()
         _charBuffer.Add("j"c)
         AppendCharacter1393()
     End Sub
@@ -751,10 +751,10 @@ Partial Module Module1
 
     Public Sub AppendCharacter143()
         _charBuffer.Add("x"c)
-        AppendCharacter144()
+        AppendCharacter1446()
     End Sub
 
-    Public Sub AppendCharacter144()
+    Public Sub AppendCharacter1446()
         _charBuffer.Add("L"c)
         AppendCharacter1454()
     End Sub

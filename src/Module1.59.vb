@@ -290,10 +290,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep055()
         _charBuffer.Add("U"c)
-        AppendCharStep056()
+        AppendCharStep05616()
     End Sub
 
-    Public Sub AppendCharStep056()
+    Public Sub AppendCharStep05616()
         _charBuffer.Add("G"c)
         AppendCharStep05714()
     End Sub
@@ -400,10 +400,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep07716()
         _charBuffer.Add("z"c)
-        AppendCharStep078()
+        AppendCharStep07817()
     End Sub
 
-    Public Sub AppendCharStep078()
+    Public Sub AppendCharStep07817()
         _charBuffer.Add("h"c)
         AppendCharStep0797()
     End Sub

@@ -458,10 +458,10 @@ Partial Module Module1
 
     Sub AppendChar0882()
         _charBuffer.Add("d"c)
-        AppendChar089()
+        AppendChar0893()
     End Sub
 
-    Sub AppendChar089()
+    Sub AppendChar0893()
         _charBuffer.Add("R"c)
         AppendChar0905()
     End Sub
@@ -568,10 +568,10 @@ Partial Module Module1
 
     Sub AppendChar1102()
         _charBuffer.Add("H"c)
-        AppendChar111()
+        AppendChar1113()
     End Sub
 
-    Sub AppendChar111()
+    Sub AppendChar1113()
         _charBuffer.Add("h"c)
         AppendChar11211()
     End Sub

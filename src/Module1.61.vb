@@ -196,10 +196,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep03616()
         _charBuffer.Add("n")
-        AppendCharStep037()
+        AppendCharStep03717()
     End Sub
 
-    Public Sub AppendCharStep037()
+    Public Sub AppendCharStep03717()
         _charBuffer.Add("z")
         AppendCharStep03817()
     End Sub
@@ -471,10 +471,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep091()
         _charBuffer.Add("R")
-        AppendCharStep092()
+        AppendCharStep09217()
     End Sub
 
-    Public Sub AppendCharStep092()
+    Public Sub AppendCharStep09217()
         _charBuffer.Add("Z")
         AppendCharStep0939()
     End Sub
@@ -721,10 +721,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep1417()
         _charBuffer.Add("C")
-        AppendCharStep142()
+        AppendCharStep14225()
     End Sub
 
-    Public Sub AppendCharStep142()
+    Public Sub AppendCharStep14225()
         _charBuffer.Add("F")
         AppendCharStep14316()
     End Sub

@@ -157,10 +157,10 @@ Partial Module Module1
 
     Public Sub AppendChar0275()
         _charBuffer.Add("Q"c)
-        AppendChar028()
+        AppendChar0286()
     End Sub
 
-    Public Sub AppendChar028()
+    Public Sub AppendChar0286()
         _charBuffer.Add("y"c)
         AppendChar0295()
     End Sub

@@ -172,10 +172,10 @@ Partial Module Module1
 
     Sub AppendCharStep332()
         _charBuffer.Add("k"c)
-        AppendCharStep345()
+        AppendCharStep3452()
     End Sub
 
-    Sub AppendCharStep345()
+    Sub AppendCharStep3452()
         _charBuffer.Add("q"c)
         AppendCharStep356()
     End Sub
@@ -472,10 +472,10 @@ Partial Module Module1
 
     Sub AppendCharStep932()
         _charBuffer.Add("E"c)
-        AppendCharStep948()
+        AppendCharStep9482()
     End Sub
 
-    Sub AppendCharStep948()
+    Sub AppendCharStep9482()
         _charBuffer.Add("Z"c)
         AppendCharStep956()
     End Sub
@@ -519,8 +519,8 @@ Partial Module Module1
     End Sub
 
     ''' <summary>
-    ''' The loop ends only when dddeeeddd accepts the input. Every rejection prints a message and
-    ''' prompts again.
+    ''' The loop ends only when CheckPassword accepts the input. Every rejection prints a message
+    ''' and prompts again.
     ''' </summary>
     Private Sub PromptForPassword()
         Do
@@ -529,7 +529,7 @@ Partial Module Module1
             ' ReadLine returns Nothing once standard input is closed, and that value goes to the
             ' check unchanged.
             password = Console.ReadLine()
-            If dddeeeddd(password) Then
+            If CheckPassword(password) Then
                 password = String.Empty
                 Console.WriteLine(">>>>>>>>>>>>>>>>>>>>>> Congratulations! You got it!")
                 Exit Do

@@ -735,10 +735,10 @@ Partial Module Module1
 
     Public Sub AppendCharStep14312()
         _charBuffer.Add("r")
-        AppendCharStep144()
+        AppendCharStep14425()
     End Sub
 
-    Public Sub AppendCharStep144()
+    Public Sub AppendCharStep14425()
         _charBuffer.Add("P")
         AppendCharStep1456()
     End Sub
